@@ -29,7 +29,7 @@ Module Module1
     ''' Plays the alert sound shipped beside the program, without waiting for it to end.
     ''' </summary>
     Public Sub PlayAlert()
-        My.Computer.Audio.Play(IO.Path.Combine(My.Application.Info.DirectoryPath, "alert.wav"), AudioPlayMode.Background)
+        My.Computer.Audio.Play(IO.Path.Combine(IO.Path.GetDirectoryName(GetType(Module1).Assembly.Location), "alert.wav"), AudioPlayMode.Background)
     End Sub
 
     Public Sub StopAlert()
