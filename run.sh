@@ -9,7 +9,7 @@ gcc -shared -fPIC -o "$top/stubs/bin/libUser32.so" "$top/stubs/user32.c" -lX11
 if [ "$1" = test ]; then
   dotnet build "$top/tests/BeagleTimer.Tests.vbproj" -nologo -v q
   xunit=$(dotnet nuget locals global-packages -l | sed 's/^[^:]*: *//')/xunit.runner.console/2.9.3/tools/net48/xunit.console.exe
-  set -- mono "$xunit" "$top/tests/bin/Debug/net48/BeagleTimer.Tests.dll" -parallel none -noshadow
+  set -- mono "$xunit" "$top/tests/bin/Debug/net48/BeagleTimer.Tests.dll" -parallel none -noshadow -appdomains denied
   run=$top/run/test
   rm -rf "$run"
 else
