@@ -24,5 +24,7 @@ dotnet "$top/stubs/bin/out/WebStandIn.dll" "$run" &
 proxy=$!
 trap 'kill $proxy' EXIT
 while [ ! -s "$run/proxy-port" ]; do sleep 0.2; done
+# Mono trusts this start's CA, and no other of the stand-in's, for runs with this HOME only.
+rm -rf "$run/.config/.mono"
 HOME=$run cert-sync --quiet --user "$run/ca.pem"
 HOME=$run PATH=$top/stubs:$PATH LD_LIBRARY_PATH=$top/stubs/bin http_proxy=http://127.0.0.1:$(cat "$run/proxy-port") "$@"
