@@ -4,7 +4,6 @@
 set -e
 top=$(cd "$(dirname "$0")" && pwd)
 dotnet build "$top/stubs/WebStandIn.vbproj" -nologo -v q -o "$top/stubs/bin/out"
-mkdir -p "$top/stubs/bin"
 gcc -shared -fPIC -o "$top/stubs/bin/libUser32.so" "$top/stubs/user32.c" -lX11
 if [ "$1" = test ]; then
   dotnet build "$top/tests/BeagleTimer.Tests.vbproj" -nologo -v q

@@ -1,4 +1,5 @@
 ''' <summary>One test a job (see JOBS.md), each through Form1 as the program joins it.</summary>
+<Collection("UI")>
 Public Class JobTests
     Private Shared ReadOnly RunFolder As String = Environment.GetEnvironmentVariable("HOME")
 

@@ -1,4 +1,5 @@
 ''' <summary>The rules that the jobs rest on: start checks, padding, the minute borrow, refusals.</summary>
+<Collection("UI")>
 Public Class RuleTests
     <Fact>
     Public Sub DecliningTheRestartLeavesTheRunningCount()

@@ -5,6 +5,7 @@ Imports System.Reflection
 ''' </summary>
 Module UI
     Private Marshal As Control
+    Private UIThread As Threading.Thread
 
     Public ReadOnly Property Forms As Global.BeagleTimer.My.MyProject.MyForms
         Get
@@ -22,16 +23,16 @@ Module UI
     Public Sub OnUI(work As Action)
         If Marshal Is Nothing Then
             Dim ready As New Threading.ManualResetEventSlim()
-            Dim thread As New Threading.Thread(Sub()
+            UIThread = New Threading.Thread(Sub()
                                          Marshal = New Control()
                                          Marshal.CreateControl()
                                          Dim unused = Marshal.Handle
                                          ready.Set()
                                          Application.Run()
                                      End Sub)
-            thread.SetApartmentState(Threading.ApartmentState.STA)
-            thread.IsBackground = True
-            thread.Start()
+            UIThread.SetApartmentState(Threading.ApartmentState.STA)
+            UIThread.IsBackground = True
+            UIThread.Start()
             ready.Wait()
         End If
         Dim failure As Exception = Nothing
@@ -43,6 +44,17 @@ Module UI
                            End Try
                        End Sub)
         If failure IsNot Nothing Then Runtime.ExceptionServices.ExceptionDispatchInfo.Capture(failure).Throw()
+    End Sub
+
+    ''' <summary>Closes every window and ends the UI thread, so the test run ends cleanly.</summary>
+    Public Sub Shutdown()
+        If Marshal Is Nothing Then Return
+        OnUI(Sub()
+                 CloseAll()
+                 Marshal.Dispose()
+                 Application.ExitThread()
+             End Sub)
+        UIThread.Join()
     End Sub
 
     ''' <summary>Closes every window, puts the settings at their defaults and starts the main window.</summary>
@@ -129,3 +141,17 @@ Module UI
         Return found
     End Function
 End Module
+
+''' <summary>All tests share the one UI thread, which ends after the last of them.</summary>
+<CollectionDefinition("UI")>
+Public Class UICollection
+    Implements ICollectionFixture(Of UIShutdown)
+End Class
+
+Public Class UIShutdown
+    Implements IDisposable
+
+    Public Sub Dispose() Implements IDisposable.Dispose
+        Shutdown()
+    End Sub
+End Class
