@@ -60,8 +60,10 @@ Module UI
     ''' <summary>Closes every window, puts the settings at their defaults and starts the main window.</summary>
     Public Function StartMain() As Form1
         CloseAll()
-        ' The flags that a new process starts with; Form1_Load sets the others.
-        Quick = False : Maid = False : EnabledCT1 = False : EnabledCT2 = False
+        ' The shared values as a new process starts with them.
+        For Each field In GetType(Module1).GetFields(BindingFlags.Public Or BindingFlags.Static)
+            field.SetValue(Nothing, If(field.FieldType.IsValueType, Activator.CreateInstance(field.FieldType), Nothing))
+        Next
         Settings.Reset()
         Forms.Form1.Show()
         Return Forms.Form1
