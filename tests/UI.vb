@@ -24,12 +24,11 @@ Module UI
         If Marshal Is Nothing Then
             Dim ready As New Threading.ManualResetEventSlim()
             UIThread = New Threading.Thread(Sub()
-                                         Marshal = New Control()
-                                         Marshal.CreateControl()
-                                         Dim unused = Marshal.Handle
-                                         ready.Set()
-                                         Application.Run()
-                                     End Sub)
+                                                Marshal = New Control()
+                                                Dim unused = Marshal.Handle
+                                                ready.Set()
+                                                Application.Run()
+                                            End Sub)
             UIThread.SetApartmentState(Threading.ApartmentState.STA)
             UIThread.IsBackground = True
             UIThread.Start()
