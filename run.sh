@@ -16,8 +16,10 @@ else
   set -- mono "$top/src/bin/Debug/net48/BeagleTimer.exe"
   run=$top/run
 fi
-# The run folder is HOME: it keeps My.Settings, the live file and explorer.log between runs.
-mkdir -p "$run"
+# The run folder is HOME: it keeps My.Settings, the live file and explorer.log between runs,
+# and fonts.conf, which fontconfig reads there.
+mkdir -p "$run/.config/fontconfig"
+cp "$top/fonts.conf" "$run/.config/fontconfig/"
 rm -f "$run/proxy-port"
 dotnet "$top/stubs/bin/out/WebStandIn.dll" "$run" &
 proxy=$!
