@@ -209,9 +209,9 @@ Partial Public Class Form1
 
     Private Sub Item1_lbl_DoubleClick(sender As Object, e As EventArgs) Handles Item1_lbl.DoubleClick
         ' Each double-click takes one minute off a running countdown and keeps the seconds, e.g.
-        ' 05:20 becomes 04:20. At 0 minutes it does nothing, so this never pushes minutes below
-        ' zero.
-        If Timer1.Enabled = True And M1 <> 0 Then
+        ' 05:20 becomes 04:20. With a minute or less left it does nothing, so the count still ends
+        ' at 00:00.
+        If Timer1.Enabled = True And M1 * 60 + S1 > 60 Then
             M1 = M1 - 1
             If M1 < 10 Then
                 MM1 = "0" & M1
@@ -225,7 +225,7 @@ Partial Public Class Form1
 
     Private Sub Item2_lbl_DoubleClick(sender As Object, e As EventArgs) Handles Item2_lbl.DoubleClick
         ' Same one-minute cut as item 1.
-        If Timer2.Enabled = True And M2 <> 0 Then
+        If Timer2.Enabled = True And M2 * 60 + S2 > 60 Then
             M2 = M2 - 1
             If M2 < 10 Then
                 MM2 = "0" & M2
@@ -239,7 +239,7 @@ Partial Public Class Form1
 
     Private Sub Item3_lbl_DoubleClick(sender As Object, e As EventArgs) Handles Item3_lbl.DoubleClick
         ' Same one-minute cut as item 1.
-        If Timer3.Enabled = True And M3 <> 0 Then
+        If Timer3.Enabled = True And M3 * 60 + S3 > 60 Then
             M3 = M3 - 1
             If M3 < 10 Then
                 MM3 = "0" & M3
@@ -253,7 +253,7 @@ Partial Public Class Form1
 
     Private Sub Item4_lbl_DoubleClick(sender As Object, e As EventArgs) Handles Item4_lbl.DoubleClick
         ' Same one-minute cut as item 1.
-        If Timer4.Enabled = True And M4 <> 0 Then
+        If Timer4.Enabled = True And M4 * 60 + S4 > 60 Then
             M4 = M4 - 1
             If M4 < 10 Then
                 MM4 = "0" & M4
@@ -267,7 +267,7 @@ Partial Public Class Form1
 
     Private Sub Item5_lbl_DoubleClick(sender As Object, e As EventArgs) Handles Item5_lbl.DoubleClick
         ' Same one-minute cut as item 1.
-        If Timer5.Enabled = True And M5 <> 0 Then
+        If Timer5.Enabled = True And M5 * 60 + S5 > 60 Then
             M5 = M5 - 1
             If M5 < 10 Then
                 MM5 = "0" & M5

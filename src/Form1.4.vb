@@ -309,8 +309,9 @@ Partial Public Class Form1
 
     Private Sub Quicktime_lbl_DoubleClick(sender As Object, e As EventArgs) Handles Quicktime_lbl.DoubleClick
         ' Each double-click takes one whole minute off and leaves the seconds, e.g. 04:37 becomes
-        ' 03:37. The MQ <> 0 test stops the click once no whole minute is left.
-        If TimerQ.Enabled And MQ <> 0 Then
+        ' 03:37. The click does nothing once a minute or less is left, so the count still ends at
+        ' 00:00.
+        If TimerQ.Enabled And MQ * 60 + SQ > 60 Then
             MQ = MQ - 1
 
             If MQ < 10 Then

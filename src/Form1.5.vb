@@ -83,7 +83,7 @@ Partial Public Class Form1
     End Sub
 
     Private Sub Item6_lbl_DoubleClick(sender As Object, e As EventArgs) Handles Item6_lbl.DoubleClick
-        If Timer6.Enabled = True And M6 <> 0 Then
+        If Timer6.Enabled = True And M6 * 60 + S6 > 60 Then
             M6 = M6 - 1
             If M6 < 10 Then
                 MM6 = "0" & M6
@@ -95,7 +95,7 @@ Partial Public Class Form1
         End If
     End Sub
     Private Sub Item7_lbl_DoubleClick(sender As Object, e As EventArgs) Handles Item7_lbl.DoubleClick
-        If Timer7.Enabled = True And M7 <> 0 Then
+        If Timer7.Enabled = True And M7 * 60 + S7 > 60 Then
             M7 = M7 - 1
             If M7 < 10 Then
                 MM7 = "0" & M7

@@ -90,6 +90,16 @@ Public Class JobTests
                  main.Quick_btn.PerformClick()
                  DoubleClick(main.Quicktime_lbl)
                  Assert.Equal("13:00", main.Quicktime_lbl.Text)
+                 main.Item6_txt.Text = "아이템"
+                 main.Apply6_btn.PerformClick()
+                 For i = 1 To 14
+                     DoubleClick(main.Item6_lbl)
+                 Next
+                 Assert.Equal("01:00", main.Item6_lbl.Text)
+                 For i = 1 To 60
+                     Tick(main.Timer6)
+                 Next
+                 Assert.Equal("Done!", main.Item6_lbl.Text)
              End Sub)
     End Sub
 
