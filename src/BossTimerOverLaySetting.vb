@@ -6,9 +6,10 @@ Public Class BossTimerOverLaySetting
     Private Declare Function GetAsyncKeyState Lib "User32" (ByVal vkey As Integer) As Integer
 
     Private Sub Timer1_Tick_1(sender As Object, e As EventArgs) Handles Timer1.Tick
-        ' GetAsyncKeyState reads the key state system-wide, so pressing Enter in any window during
-        ' a 250 ms poll applies and saves the position.
-        Dim bEnter As Boolean = GetAsyncKeyState(13) <> 0 '엔터
+        ' GetAsyncKeyState reads the key state system-wide, so holding Enter in any window during
+        ' a 250 ms poll applies and saves the position. Only the high bit (down now) counts: the
+        ' low bit also tells of a press before this window opened.
+        Dim bEnter As Boolean = (GetAsyncKeyState(13) And &H8000) <> 0 '엔터
         Dim ssLeft As Integer
         Dim ssTop As Integer
 
