@@ -408,12 +408,17 @@ Partial Public Class Form1
     End Sub
 
 
-    Private Sub CheckLive_Tick(sender As Object, e As EventArgs) Handles CheckLive.Tick
+    Private Async Sub CheckLive_Tick(sender As Object, e As EventArgs) Handles CheckLive.Tick
         Dim stResponse As String
         ' New WebClient를 생성
-        With New WebClient
-            stResponse = .DownloadString("https://api.twitch.tv/kraken/streams?client_id=YOUR_CLIENT_ID&channel=examplestreamer")
-        End With
+        ' The window goes on while the answer is awaited; with no answer the marks stay as they are.
+        Try
+            With New WebClient
+                stResponse = Await .DownloadStringTaskAsync("https://api.twitch.tv/kraken/streams?client_id=YOUR_CLIENT_ID&channel=examplestreamer")
+            End With
+        Catch ex As WebException
+            Return
+        End Try
         Dim keyword As String = "created_at"
         ' 특정 문자열의 위치를 반환
         Dim iPos As Integer = stResponse.IndexOf(keyword)

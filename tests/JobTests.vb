@@ -310,8 +310,18 @@ Public Class JobTests
                  Dim live = IO.Path.Combine(RunFolder, "live")
                  IO.File.WriteAllText(live, "examplestreamer" & vbLf)
                  Tick(main.CheckLive)
-                 Assert.True(main.OnAir_Pic.Visible)
+                 Assert.True(WaitFor(Function() main.OnAir_Pic.Visible, 5))
                  Assert.True(main.OnAir_btn.Visible)
+                 ' With the API out of reach the program goes on and the marks stay.
+                 Dim proxy = Net.WebRequest.DefaultWebProxy
+                 Net.WebRequest.DefaultWebProxy = New Net.WebProxy("http://127.0.0.1:1")
+                 Try
+                     Tick(main.CheckLive)
+                 Finally
+                     Net.WebRequest.DefaultWebProxy = proxy
+                 End Try
+                 WaitFor(Function() False, 1)
+                 Assert.True(main.OnAir_Pic.Visible)
                  Dim log = IO.Path.Combine(RunFolder, "explorer.log")
                  IO.File.Delete(log)
                  main.OnAir_btn.PerformClick()
@@ -319,7 +329,7 @@ Public Class JobTests
                  Assert.Equal("http://twitch.tv/examplestreamer", IO.File.ReadAllText(log).Trim())
                  IO.File.WriteAllText(live, "otherstreamer" & vbLf)
                  Tick(main.CheckLive)
-                 Assert.False(main.OnAir_Pic.Visible)
+                 Assert.True(WaitFor(Function() Not main.OnAir_Pic.Visible, 5))
                  Assert.False(main.OnAir_btn.Visible)
              End Sub)
     End Sub
