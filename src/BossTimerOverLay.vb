@@ -82,6 +82,7 @@ Public Class BossTimerOverLay
     ''' after midnight.
     ''' </summary>
     Private Sub CountTimer_Tick(sender As Object, e As EventArgs) Handles CountTimer.Tick
+        Dim oldImage As Image = PictureBox1.Image
         Select Case DateTime.Now.DayOfWeek
             Case 1
                 PictureBox1.Image = My.Resources.mon
@@ -98,14 +99,22 @@ Public Class BossTimerOverLay
             Case 0
                 PictureBox1.Image = My.Resources.sun
         End Select
+        ' Each My.Resources read is a new bitmap, so the one replaced is released here.
+        oldImage.Dispose()
     End Sub
 
+    ' The minute that Timer1_Tick last checked, as its HHmm00 text.
+    Private CheckedTime As String = DateTime.Now.ToString("HHmm") & "00"
+
     ''' <summary>
-    ''' Runs once a second. An alert fires only when a tick lands inside the exact listed second of
-    ''' local 24-hour time, on a listed weekday.
+    ''' Runs once a second. The listed times all fall on second 00, so each minute of local 24-hour
+    ''' time is checked once, on its first tick: a late tick that skips second 00 still raises the
+    ''' alert of a listed time, on a listed weekday.
     ''' </summary>
     Private Sub Timer1_Tick(sender As Object, e As EventArgs) Handles Timer1.Tick
-        Dim timestr As String = DateTime.Now.ToString("HHmmss")
+        Dim timestr As String = DateTime.Now.ToString("HHmm") & "00"
+        If timestr = CheckedTime Then Return
+        CheckedTime = timestr
         ' Weekday numbers below are 0 = Sunday, 1 = Monday, through 6 = Saturday.
         Dim daystr As Integer = DateTime.Now.DayOfWeek
 

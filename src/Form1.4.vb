@@ -173,11 +173,14 @@ Partial Public Class Form1
         My.Settings.Item7 = Item7_txt.Text
     End Sub
 
+    ' The minute of LoyalTrade's last tick.
+    Private LoyalTradeMinute As Integer = Minute(Now)
+
     Private Sub LoyalTrade_Tick(sender As Object, e As EventArgs) Handles LoyalTrade.Tick
-        ' Fires only in the second when the local hour is 0, 3, 6 … 21 and minute and second are
-        ' 0, e.g. 15:00:00. The tick interval must be short enough to land inside that second, and
-        ' a shorter interval can land in it more than once.
-        If Hour(Now) Mod 3 = 0 And Minute(Now) = 0 And Second(Now) = 0 Then
+        ' Fires once, on the first tick of minute 0 when the local hour is 0, 3, 6 … 21, e.g.
+        ' 15:00:00, so a late tick that skips second 0 still fires.
+        Dim tickTime As Date = Now
+        If Hour(tickTime) Mod 3 = 0 And Minute(tickTime) = 0 And LoyalTradeMinute <> 0 Then
             MT = 4
             PlayAlert()
             If Application.OpenForms.Count >= 2 Then
@@ -187,6 +190,7 @@ Partial Public Class Form1
                 frmMSGctrl.Show()
             End If
         End If
+        LoyalTradeMinute = Minute(tickTime)
     End Sub
 
     Private Sub LoyalTrade_chk_CheckedChanged(sender As Object, e As EventArgs) Handles LoyalTrade_chk.CheckedChanged

@@ -313,8 +313,13 @@ Partial Public Class Form1
 
     End Sub
 
+    ' The minute of MrPha_tmr's last tick.
+    Private MrPhaMinute As Integer = Minute(Now)
+
     Private Sub MrPha_tmr_Tick(sender As Object, e As EventArgs) Handles MrPha_tmr.Tick
-        If Hour(Now) Mod 4 = 0 And Minute(Now) = 40 And Second(Now) = 0 Then
+        ' Fires once, on the first tick of minute 40, so a late tick that skips second 0 still fires.
+        Dim tickTime As Date = Now
+        If Hour(tickTime) Mod 4 = 0 And Minute(tickTime) = 40 And MrPhaMinute <> 40 Then
             MT = 7
             PlayAlert()
             If Application.OpenForms.Count >= 2 Then
@@ -324,6 +329,7 @@ Partial Public Class Form1
                 frmMSGctrl.Show()
             End If
         End If
+        MrPhaMinute = Minute(tickTime)
     End Sub
     Private Sub Cutom1_btn_Click(sender As Object, e As EventArgs) Handles Cutom1_btn.Click
         If EnabledCT1 = False Then
