@@ -34,8 +34,8 @@ Public Class AddCustom
             If (CS_txt.Text = "") Then
                 CS_txt.Text = "0"
             End If
-            ' A non-numeric entry makes CInt throw; the empty Catch keeps the dialog open with no
-            ' timer enabled and nothing saved.
+            ' A non-numeric or too large entry throws; the Catch shows the error and keeps the
+            ' dialog open with no timer enabled and nothing saved.
             Try
                 If (CTInput = 1) Then
                     ' Example: 1 h, 30 m, 0 s entered at 10:00:00 gives 11:30:00.
@@ -62,6 +62,7 @@ Public Class AddCustom
                     Me.Close()
                 End If
             Catch ex As Exception
+                MsgBox("시간 정보를 정확히 입력하세요.", MsgBoxStyle.Critical, "Error")
             End Try
         End If
         

@@ -298,7 +298,7 @@ Partial Public Class Form1
     Private Sub Button1_Click(sender As Object, e As EventArgs) Handles Button1.Click
         ' In Visual Basic a Nothing string compares equal to "", so this holds for empty labels.
         ' Form3 opens only while none of these countdowns is on show.
-        If Item1_lbl.Text = Nothing And Item2_lbl.Text = Nothing And Item3_lbl.Text = Nothing And Item4_lbl.Text = Nothing And Item5_lbl.Text = Nothing And Quicktime_lbl.Text = Nothing Then
+        If Item1_lbl.Text = Nothing And Item2_lbl.Text = Nothing And Item3_lbl.Text = Nothing And Item4_lbl.Text = Nothing And Item5_lbl.Text = Nothing And Item6_lbl.Text = Nothing And Item7_lbl.Text = Nothing And Quicktime_lbl.Text = Nothing Then
             Form3.Show()
         Else
             MsgBox("타이머가 활성화 되어 있지 않아야 합니다.", MsgBoxStyle.Critical, "오류")

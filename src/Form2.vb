@@ -19,21 +19,22 @@ Public Class Form2
         Dim minuteStr As String
         Dim secondStr As String
 
-        tmp = Hour(Now)
+        Dim tickTime As Date = Now
+        tmp = Hour(tickTime)
         If (tmp < 10) Then
             hourStr = "0" & CStr(tmp)
         Else
             hourStr = CStr(tmp)
         End If
 
-        tmpMin = Minute(Now)
+        tmpMin = Minute(tickTime)
         If (tmpMin < 10) Then
             minuteStr = "0" & CStr(tmpMin)
         Else
             minuteStr = CStr(tmpMin)
         End If
 
-        tmpSec = Second(Now)
+        tmpSec = Second(tickTime)
         If (tmpSec < 10) Then
             secondStr = "0" & CStr(tmpSec)
         Else
@@ -44,10 +45,13 @@ Public Class Form2
         If My.Settings.Is24H = 1 Then
             NowTimer_lbl.Text = "현재시각 " + hourStr + ":" + minuteStr + ":" + secondStr
         Else
-            ' Noon stays "12 PM", but hour 0 is never mapped to 12, so midnight shows as "00 AM".
+            ' Noon stays "12 PM", and hour 0 shows as "12 AM".
             If (12 = tmp) Then
                 hourStr = CStr(tmp)
                 ampm = "PM"
+            ElseIf (0 = tmp) Then
+                hourStr = "12"
+                ampm = "AM"
             ElseIf (tmp > 12) Then
                 ' Afternoon hours drop by 12, e.g. 13 becomes "01 PM" and 23 becomes "11 PM".
                 tmp = CInt(tmp) - 12

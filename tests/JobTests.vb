@@ -175,7 +175,7 @@ Public Class JobTests
                  dialog.CH_txt.Text = "" : dialog.CM_txt.Text = "" : dialog.CS_txt.Text = ""
                  Assert.Equal({"Error"}, Dialogs(Sub() dialog.Button1.PerformClick(), Answer(DialogResult.OK)))
                  dialog.CS_txt.Text = "하나"
-                 dialog.Button1.PerformClick()
+                 Assert.Equal({"Error"}, Dialogs(Sub() dialog.Button1.PerformClick(), Answer(DialogResult.OK)))
                  Assert.True(dialog.Visible)
                  Assert.False(EnabledCT1)
                  dialog.CS_txt.Text = "1"
