@@ -19,10 +19,8 @@ Public Class AddCustom
     Private Sub Button1_Click(sender As Object, e As EventArgs) Handles Button1.Click
         ' Only all three blank is an error; any filled field lets the rest default to zero.
         If (CH_txt.Text = "" And CM_txt.Text = "" And CS_txt.Text = "") Then
-            'A단계
             MsgBox("시간 정보를 정확히 입력하세요.", MsgBoxStyle.Critical, "Error")
         Else
-            'B단계
             If (CH_txt.Text = "") Then
                 ' Blank fields become "0" so CInt below can parse them, and that "0" is what gets
                 ' saved.

@@ -1,6 +1,4 @@
 Imports System.Drawing.Imaging
-Imports System.Drawing.Drawing2D
-Imports System.Math
 
 Public Class BossTimerOverLay
 

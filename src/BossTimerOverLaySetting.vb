@@ -1,7 +1,3 @@
-Imports System.Drawing.Drawing2D
-Imports System.Drawing.Imaging
-Imports System.Math
-
 Public Class BossTimerOverLaySetting
     Private Declare Function GetAsyncKeyState Lib "User32" (ByVal vkey As Integer) As Integer
 

@@ -1,11 +1,6 @@
-Imports System.Security.Cryptography
-Imports System.Media
-Imports Microsoft.VisualBasic
 Imports System.Net
 Partial Public Class Form1
     Inherits System.Windows.Forms.Form
-
-    'Windows Form 디자이너에 필요합니다.
 
     Private Sub Horse7_btn_Click(sender As Object, e As EventArgs) Handles Horse7_btn.Click
         If Item7_lbl.Text <> "" Then
