@@ -1,7 +1,7 @@
 Public Class BossTimerOverLaySetting
     Private Declare Function GetAsyncKeyState Lib "User32" (ByVal vkey As Integer) As Integer
 
-    Private Sub Timer1_Tick_1(sender As Object, e As EventArgs) Handles Timer1.Tick
+    Private Sub Timer1_Tick(sender As Object, e As EventArgs) Handles Timer1.Tick
         ' GetAsyncKeyState reads the key state system-wide, so holding Enter in any window during
         ' a 250 ms poll applies and saves the position. Only the high bit (down now) counts: the
         ' low bit also tells of a press before this window opened.

@@ -326,7 +326,7 @@ Partial Public Class Form1
         End If
         MrPhaMinute = Minute(tickTime)
     End Sub
-    Private Sub Cutom1_btn_Click(sender As Object, e As EventArgs) Handles Cutom1_btn.Click
+    Private Sub Custom1_btn_Click(sender As Object, e As EventArgs) Handles Custom1_btn.Click
         If EnabledCT1 = False Then
             CTInput = 1
             AddCustom.Show()
@@ -337,7 +337,7 @@ Partial Public Class Form1
         End If
     End Sub
 
-    Private Sub Cusutom2_btn_Click(sender As Object, e As EventArgs) Handles Cusutom2_btn.Click
+    Private Sub Custom2_btn_Click(sender As Object, e As EventArgs) Handles Custom2_btn.Click
         If EnabledCT2 = False Then
             CTInput = 2
             AddCustom.Show()
@@ -436,7 +436,7 @@ Partial Public Class Form1
 
     End Sub
 
-    Private Sub Button3_Click(sender As Object, e As EventArgs) Handles OnAir_btn.Click
+    Private Sub OnAir_btn_Click(sender As Object, e As EventArgs) Handles OnAir_btn.Click
         Shell("explorer " & """" & "http://twitch.tv/examplestreamer" & """", vbMinimizedFocus)
     End Sub
 

@@ -328,7 +328,7 @@ Partial Public Class Form1
         End If
     End Sub
 
-    Private Sub Sr_btn_Click_1(sender As Object, e As EventArgs) Handles Sr_btn.Click
+    Private Sub Sr_btn_Click(sender As Object, e As EventArgs) Handles Sr_btn.Click
         If Not sr Then
             sr = True
             Sr_lbl.Visible = True

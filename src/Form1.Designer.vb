@@ -87,8 +87,8 @@ Partial Class Form1
         Me.Custom2_tmr = New System.Windows.Forms.Timer(Me.components)
         Me.MrPha_tmr = New System.Windows.Forms.Timer(Me.components)
         Me.MrPha_chk = New System.Windows.Forms.CheckBox()
-        Me.Cutom1_btn = New System.Windows.Forms.Button()
-        Me.Cusutom2_btn = New System.Windows.Forms.Button()
+        Me.Custom1_btn = New System.Windows.Forms.Button()
+        Me.Custom2_btn = New System.Windows.Forms.Button()
         Me.Label6 = New System.Windows.Forms.Label()
         Me.Custom1_lbl = New System.Windows.Forms.Label()
         Me.Label7 = New System.Windows.Forms.Label()
@@ -839,25 +839,25 @@ Partial Class Form1
         Me.MrPha_chk.Text = "파트리지오 알림 보이기"
         Me.MrPha_chk.UseVisualStyleBackColor = True
         '
-        'Cutom1_btn
+        'Custom1_btn
         '
-        Me.Cutom1_btn.Image = CType(resources.GetObject("Cutom1_btn.Image"), System.Drawing.Image)
-        Me.Cutom1_btn.Location = New System.Drawing.Point(396, 9)
-        Me.Cutom1_btn.Name = "Cutom1_btn"
-        Me.Cutom1_btn.Size = New System.Drawing.Size(50, 50)
-        Me.Cutom1_btn.TabIndex = 20
-        Me.Cutom1_btn.TabStop = False
-        Me.Cutom1_btn.UseVisualStyleBackColor = True
+        Me.Custom1_btn.Image = CType(resources.GetObject("Custom1_btn.Image"), System.Drawing.Image)
+        Me.Custom1_btn.Location = New System.Drawing.Point(396, 9)
+        Me.Custom1_btn.Name = "Custom1_btn"
+        Me.Custom1_btn.Size = New System.Drawing.Size(50, 50)
+        Me.Custom1_btn.TabIndex = 20
+        Me.Custom1_btn.TabStop = False
+        Me.Custom1_btn.UseVisualStyleBackColor = True
         '
-        'Cusutom2_btn
+        'Custom2_btn
         '
-        Me.Cusutom2_btn.Image = CType(resources.GetObject("Cusutom2_btn.Image"), System.Drawing.Image)
-        Me.Cusutom2_btn.Location = New System.Drawing.Point(396, 67)
-        Me.Cusutom2_btn.Name = "Cusutom2_btn"
-        Me.Cusutom2_btn.Size = New System.Drawing.Size(50, 50)
-        Me.Cusutom2_btn.TabIndex = 20
-        Me.Cusutom2_btn.TabStop = False
-        Me.Cusutom2_btn.UseVisualStyleBackColor = True
+        Me.Custom2_btn.Image = CType(resources.GetObject("Custom2_btn.Image"), System.Drawing.Image)
+        Me.Custom2_btn.Location = New System.Drawing.Point(396, 67)
+        Me.Custom2_btn.Name = "Custom2_btn"
+        Me.Custom2_btn.Size = New System.Drawing.Size(50, 50)
+        Me.Custom2_btn.TabIndex = 20
+        Me.Custom2_btn.TabStop = False
+        Me.Custom2_btn.UseVisualStyleBackColor = True
         '
         'Label6
         '
@@ -969,8 +969,8 @@ Partial Class Form1
         Me.Controls.Add(Me.OnAir_btn)
         Me.Controls.Add(Me.Button2)
         Me.Controls.Add(Me.PictureBox3)
-        Me.Controls.Add(Me.Cusutom2_btn)
-        Me.Controls.Add(Me.Cutom1_btn)
+        Me.Controls.Add(Me.Custom2_btn)
+        Me.Controls.Add(Me.Custom1_btn)
         Me.Controls.Add(Me.MrPha_chk)
         Me.Controls.Add(Me.Stop7_btn)
         Me.Controls.Add(Me.Stop6_btn)

@@ -27,8 +27,8 @@ Partial Class Form1
     Friend WithEvents Custom2_tmr As Timer
     Friend WithEvents MrPha_tmr As Timer
     Friend WithEvents MrPha_chk As CheckBox
-    Friend WithEvents Cutom1_btn As Button
-    Friend WithEvents Cusutom2_btn As Button
+    Friend WithEvents Custom1_btn As Button
+    Friend WithEvents Custom2_btn As Button
     Friend WithEvents Label6 As Label
     Friend WithEvents Custom1_lbl As Label
     Friend WithEvents Label7 As Label

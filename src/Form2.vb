@@ -12,33 +12,33 @@ Public Class Form2
 
     Private Sub Timer1_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Timer1.Tick
         Dim ampm As String
-        Dim tmp As Integer
-        Dim tmpMin As Integer
-        Dim tmpSec As Integer
+        Dim hourNum As Integer
+        Dim minuteNum As Integer
+        Dim secondNum As Integer
         Dim hourStr As String
         Dim minuteStr As String
         Dim secondStr As String
 
         Dim tickTime As Date = Now
-        tmp = Hour(tickTime)
-        If (tmp < 10) Then
-            hourStr = "0" & CStr(tmp)
+        hourNum = Hour(tickTime)
+        If (hourNum < 10) Then
+            hourStr = "0" & CStr(hourNum)
         Else
-            hourStr = CStr(tmp)
+            hourStr = CStr(hourNum)
         End If
 
-        tmpMin = Minute(tickTime)
-        If (tmpMin < 10) Then
-            minuteStr = "0" & CStr(tmpMin)
+        minuteNum = Minute(tickTime)
+        If (minuteNum < 10) Then
+            minuteStr = "0" & CStr(minuteNum)
         Else
-            minuteStr = CStr(tmpMin)
+            minuteStr = CStr(minuteNum)
         End If
 
-        tmpSec = Second(tickTime)
-        If (tmpSec < 10) Then
-            secondStr = "0" & CStr(tmpSec)
+        secondNum = Second(tickTime)
+        If (secondNum < 10) Then
+            secondStr = "0" & CStr(secondNum)
         Else
-            secondStr = CStr(tmpSec)
+            secondStr = CStr(secondNum)
         End If
 
         ' Only a stored value of 1 gives 24-hour display; any other value falls through to AM/PM.
@@ -46,27 +46,27 @@ Public Class Form2
             NowTimer_lbl.Text = "현재시각 " + hourStr + ":" + minuteStr + ":" + secondStr
         Else
             ' Noon stays "12 PM", and hour 0 shows as "12 AM".
-            If (12 = tmp) Then
-                hourStr = CStr(tmp)
+            If (12 = hourNum) Then
+                hourStr = CStr(hourNum)
                 ampm = "PM"
-            ElseIf (0 = tmp) Then
+            ElseIf (0 = hourNum) Then
                 hourStr = "12"
                 ampm = "AM"
-            ElseIf (tmp > 12) Then
+            ElseIf (hourNum > 12) Then
                 ' Afternoon hours drop by 12, e.g. 13 becomes "01 PM" and 23 becomes "11 PM".
-                tmp = CInt(tmp) - 12
-                If (tmp < 10) Then
-                    hourStr = "0" & CStr(tmp)
+                hourNum = hourNum - 12
+                If (hourNum < 10) Then
+                    hourStr = "0" & CStr(hourNum)
                 Else
-                    hourStr = CStr(tmp)
+                    hourStr = CStr(hourNum)
                 End If
 
                 ampm = "PM"
             Else
-                If (tmp < 10) Then
-                    hourStr = "0" & CStr(tmp)
+                If (hourNum < 10) Then
+                    hourStr = "0" & CStr(hourNum)
                 Else
-                    hourStr = CStr(tmp)
+                    hourStr = CStr(hourNum)
                 End If
 
                 ampm = "AM"

@@ -169,7 +169,7 @@ Public Class JobTests
         OnUI(Sub()
                  Dim main = StartMain()
                  Settings.CM1 = "7"
-                 main.Cutom1_btn.PerformClick()
+                 main.Custom1_btn.PerformClick()
                  Dim dialog = Forms.AddCustom
                  Assert.Equal("7", dialog.CM_txt.Text)
                  dialog.CH_txt.Text = "" : dialog.CM_txt.Text = "" : dialog.CS_txt.Text = ""
@@ -187,11 +187,11 @@ Public Class JobTests
                  Assert.True(WaitFor(Function() Forms.frmMSGctrl.Visible, 4))
                  Assert.Equal("커스텀 알람 시간입니다.", Forms.frmMSGctrl.Msg_lbl.Text)
                  Assert.False(main.Custom1_lbl.Visible)
-                 main.Cusutom2_btn.PerformClick()
+                 main.Custom2_btn.PerformClick()
                  Forms.AddCustom.CH_txt.Text = "1"
                  Forms.AddCustom.Button1.PerformClick()
                  Assert.True(main.Custom2_tmr.Enabled)
-                 main.Cusutom2_btn.PerformClick()
+                 main.Custom2_btn.PerformClick()
                  Assert.False(main.Custom2_tmr.Enabled)
                  Assert.False(main.Custom2_lbl.Visible)
              End Sub)
