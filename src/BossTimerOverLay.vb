@@ -51,22 +51,21 @@ Public Class BossTimerOverLay
 
         imgAttr.Dispose()
 
-        ' DayOfWeek runs from Sunday = 0 to Saturday = 6, so these seven cases cover every day and
-        ' an image is always set.
+        ' These seven cases cover every day, so an image is always set.
         Select Case DateTime.Now.DayOfWeek
-            Case 1
+            Case DayOfWeek.Monday
                 PictureBox1.Image = My.Resources.mon
-            Case 2
+            Case DayOfWeek.Tuesday
                 PictureBox1.Image = My.Resources.tue
-            Case 3
+            Case DayOfWeek.Wednesday
                 PictureBox1.Image = My.Resources.wed
-            Case 4
+            Case DayOfWeek.Thursday
                 PictureBox1.Image = My.Resources.thu
-            Case 5
+            Case DayOfWeek.Friday
                 PictureBox1.Image = My.Resources.fri
-            Case 6
+            Case DayOfWeek.Saturday
                 PictureBox1.Image = My.Resources.sat
-            Case 0
+            Case DayOfWeek.Sunday
                 PictureBox1.Image = My.Resources.sun
         End Select
     End Sub
@@ -82,19 +81,19 @@ Public Class BossTimerOverLay
     Private Sub CountTimer_Tick(sender As Object, e As EventArgs) Handles CountTimer.Tick
         Dim oldImage As Image = PictureBox1.Image
         Select Case DateTime.Now.DayOfWeek
-            Case 1
+            Case DayOfWeek.Monday
                 PictureBox1.Image = My.Resources.mon
-            Case 2
+            Case DayOfWeek.Tuesday
                 PictureBox1.Image = My.Resources.tue
-            Case 3
+            Case DayOfWeek.Wednesday
                 PictureBox1.Image = My.Resources.wed
-            Case 4
+            Case DayOfWeek.Thursday
                 PictureBox1.Image = My.Resources.thu
-            Case 5
+            Case DayOfWeek.Friday
                 PictureBox1.Image = My.Resources.fri
-            Case 6
+            Case DayOfWeek.Saturday
                 PictureBox1.Image = My.Resources.sat
-            Case 0
+            Case DayOfWeek.Sunday
                 PictureBox1.Image = My.Resources.sun
         End Select
         ' Each My.Resources read is a new bitmap, so the one replaced is released here.
@@ -113,13 +112,12 @@ Public Class BossTimerOverLay
         Dim timestr As String = DateTime.Now.ToString("HHmm") & "00"
         If timestr = CheckedTime Then Return
         CheckedTime = timestr
-        ' Weekday numbers below are 0 = Sunday, 1 = Monday, through 6 = Saturday.
-        Dim daystr As Integer = DateTime.Now.DayOfWeek
+        Dim today As DayOfWeek = DateTime.Now.DayOfWeek
 
         Select Case timestr
             ' Fires on Sunday only.
             Case "000500" '0시5분
-                If daystr = 0 Then
+                If today = DayOfWeek.Sunday Then
                     PlayAlert()
                     ' Each alert closes the notice, sets MT and BName, then shows it again, so the
                     ' values are assigned before Show.
@@ -130,44 +128,44 @@ Public Class BossTimerOverLay
                 End If
                 Return
             Case "015000" '1시50분
-                Select Case daystr
-                    Case 1
+                Select Case today
+                    Case DayOfWeek.Monday
                         PlayAlert()
                         frmMSGctrl.Close()
                         MT = 9
                         BName = "크자카"
                         frmMSGctrl.Show()
-                    Case 2
+                    Case DayOfWeek.Tuesday
                         PlayAlert()
                         frmMSGctrl.Close()
                         MT = 9
                         BName = "크자카"
                         frmMSGctrl.Show()
-                    Case 3
+                    Case DayOfWeek.Wednesday
                         PlayAlert()
                         frmMSGctrl.Close()
                         MT = 9
                         BName = "누베르"
                         frmMSGctrl.Show()
-                    Case 4
+                    Case DayOfWeek.Thursday
                         PlayAlert()
                         frmMSGctrl.Close()
                         MT = 9
                         BName = "쿠툼"
                         frmMSGctrl.Show()
-                    Case 5
+                    Case DayOfWeek.Friday
                         PlayAlert()
                         frmMSGctrl.Close()
                         MT = 9
                         BName = "카란다"
                         frmMSGctrl.Show()
-                    Case 6
+                    Case DayOfWeek.Saturday
                         PlayAlert()
                         frmMSGctrl.Close()
                         MT = 9
                         BName = "카란다"
                         frmMSGctrl.Show()
-                    Case 0
+                    Case DayOfWeek.Sunday
                         PlayAlert()
                         frmMSGctrl.Close()
                         MT = 9
@@ -176,44 +174,44 @@ Public Class BossTimerOverLay
 
                 End Select
             Case "105000" '10시50분
-                Select Case daystr
-                    Case 1
+                Select Case today
+                    Case DayOfWeek.Monday
                         PlayAlert()
                         frmMSGctrl.Close()
                         MT = 9
                         BName = "크자카, 누베르"
                         frmMSGctrl.Show()
-                    Case 2
+                    Case DayOfWeek.Tuesday
                         PlayAlert()
                         frmMSGctrl.Close()
                         MT = 9
                         BName = "크자카, 쿠툼"
                         frmMSGctrl.Show()
-                    Case 3
+                    Case DayOfWeek.Wednesday
                         PlayAlert()
                         frmMSGctrl.Close()
                         MT = 9
                         BName = "누베르, 쿠툼"
                         frmMSGctrl.Show()
-                    Case 4
+                    Case DayOfWeek.Thursday
                         PlayAlert()
                         frmMSGctrl.Close()
                         MT = 9
                         BName = "크자카, 누베르"
                         frmMSGctrl.Show()
-                    Case 5
+                    Case DayOfWeek.Friday
                         PlayAlert()
                         frmMSGctrl.Close()
                         MT = 9
                         BName = "크자카, 쿠툼"
                         frmMSGctrl.Show()
-                    Case 6
+                    Case DayOfWeek.Saturday
                         PlayAlert()
                         frmMSGctrl.Close()
                         MT = 9
                         BName = "누베르, 쿠툼"
                         frmMSGctrl.Show()
-                    Case 0
+                    Case DayOfWeek.Sunday
                         PlayAlert()
                         frmMSGctrl.Close()
                         MT = 9
@@ -222,44 +220,44 @@ Public Class BossTimerOverLay
 
                 End Select
             Case "155000" '15시50분
-                Select Case daystr
-                    Case 1
+                Select Case today
+                    Case DayOfWeek.Monday
                         PlayAlert()
                         frmMSGctrl.Close()
                         MT = 9
                         BName = "크자카, 쿠툼"
                         frmMSGctrl.Show()
-                    Case 2
+                    Case DayOfWeek.Tuesday
                         PlayAlert()
                         frmMSGctrl.Close()
                         MT = 9
                         BName = "크자카, 누베르"
                         frmMSGctrl.Show()
-                    Case 3
+                    Case DayOfWeek.Wednesday
                         PlayAlert()
                         frmMSGctrl.Close()
                         MT = 9
                         BName = "크자카, 누베르"
                         frmMSGctrl.Show()
-                    Case 4
+                    Case DayOfWeek.Thursday
                         PlayAlert()
                         frmMSGctrl.Close()
                         MT = 9
                         BName = "카란다, 쿠툼"
                         frmMSGctrl.Show()
-                    Case 5
+                    Case DayOfWeek.Friday
                         PlayAlert()
                         frmMSGctrl.Close()
                         MT = 9
                         BName = "카란다, 누베르"
                         frmMSGctrl.Show()
-                    Case 6
+                    Case DayOfWeek.Saturday
                         PlayAlert()
                         frmMSGctrl.Close()
                         MT = 9
                         BName = "카란다, 크자카"
                         frmMSGctrl.Show()
-                    Case 0
+                    Case DayOfWeek.Sunday
                         PlayAlert()
                         frmMSGctrl.Close()
                         MT = 9
@@ -269,7 +267,7 @@ Public Class BossTimerOverLay
                 End Select
             Case "185000" '18시50분
                 ' Fires on Saturday only.
-                If daystr = 6 Then
+                If today = DayOfWeek.Saturday Then
                     PlayAlert()
                     frmMSGctrl.Close()
                     MT = 9
@@ -278,38 +276,38 @@ Public Class BossTimerOverLay
                 End If
             Case "195000" '19시50분
                 ' There is no Saturday case, so nothing fires at this time on Saturday.
-                Select Case daystr
-                    Case 1
+                Select Case today
+                    Case DayOfWeek.Monday
                         PlayAlert()
                         frmMSGctrl.Close()
                         MT = 9
                         BName = "카란다, 누베르"
                         frmMSGctrl.Show()
-                    Case 2
+                    Case DayOfWeek.Tuesday
                         PlayAlert()
                         frmMSGctrl.Close()
                         MT = 9
                         BName = "카란다, 쿠툼"
                         frmMSGctrl.Show()
-                    Case 3
+                    Case DayOfWeek.Wednesday
                         PlayAlert()
                         frmMSGctrl.Close()
                         MT = 9
                         BName = "카란다, 크자카"
                         frmMSGctrl.Show()
-                    Case 4
+                    Case DayOfWeek.Thursday
                         PlayAlert()
                         frmMSGctrl.Close()
                         MT = 9
                         BName = "누베르, 쿠툼"
                         frmMSGctrl.Show()
-                    Case 5
+                    Case DayOfWeek.Friday
                         PlayAlert()
                         frmMSGctrl.Close()
                         MT = 9
                         BName = "크자카, 쿠툼"
                         frmMSGctrl.Show()
-                    Case 0
+                    Case DayOfWeek.Sunday
                         PlayAlert()
                         frmMSGctrl.Close()
                         MT = 9
@@ -320,38 +318,38 @@ Public Class BossTimerOverLay
                 Return
             Case "233500" '23시35분
                 ' There is no Saturday case, so nothing fires at this time on Saturday.
-                Select Case daystr
-                    Case 1
+                Select Case today
+                    Case DayOfWeek.Monday
                         PlayAlert()
                         frmMSGctrl.Close()
                         MT = 9
                         BName = "오핀"
                         frmMSGctrl.Show()
-                    Case 2
+                    Case DayOfWeek.Tuesday
                         PlayAlert()
                         frmMSGctrl.Close()
                         MT = 9
                         BName = "가모스"
                         frmMSGctrl.Show()
-                    Case 3
+                    Case DayOfWeek.Wednesday
                         PlayAlert()
                         frmMSGctrl.Close()
                         MT = 9
                         BName = "오핀"
                         frmMSGctrl.Show()
-                    Case 4
+                    Case DayOfWeek.Thursday
                         PlayAlert()
                         frmMSGctrl.Close()
                         MT = 9
                         BName = "가모스"
                         frmMSGctrl.Show()
-                    Case 5
+                    Case DayOfWeek.Friday
                         PlayAlert()
                         frmMSGctrl.Close()
                         MT = 9
                         BName = "오핀"
                         frmMSGctrl.Show()
-                    Case 0
+                    Case DayOfWeek.Sunday
                         PlayAlert()
                         frmMSGctrl.Close()
                         MT = 9

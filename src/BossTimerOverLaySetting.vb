@@ -5,7 +5,7 @@ Public Class BossTimerOverLaySetting
         ' GetAsyncKeyState reads the key state system-wide, so holding Enter in any window during
         ' a 250 ms poll applies and saves the position. Only the high bit (down now) counts: the
         ' low bit also tells of a press before this window opened.
-        Dim bEnter As Boolean = (GetAsyncKeyState(13) And &H8000) <> 0 '엔터
+        Dim bEnter As Boolean = (GetAsyncKeyState(Keys.Enter) And &H8000) <> 0
         Dim ssLeft As Integer
         Dim ssTop As Integer
 

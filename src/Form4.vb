@@ -4,7 +4,7 @@ Public Class Form4
     Private Sub Timer1_Tick(sender As Object, e As EventArgs) Handles Timer1.Tick
         ' Polled every 250 ms; the high bit (down now) counts, so Enter is caught even when this
         ' window lacks focus, and a press from before this window opened is not.
-        Dim key_ent As Boolean = ((GetAsyncKeyState(&HD) And &H8000) <> 0)
+        Dim key_ent As Boolean = ((GetAsyncKeyState(Keys.Enter) And &H8000) <> 0)
         If key_ent = True Then
             Dim x As Integer
             Dim y As Integer
