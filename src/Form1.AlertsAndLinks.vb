@@ -44,8 +44,6 @@ Partial Public Class Form1
             Form2.Item7_lbl.Text = Item7_txt.Text
             Form2.Time7_lbl.Text = MM7 & ":" & SS7
             Timer7.Enabled = True
-        Else
-
         End If
     End Sub
 

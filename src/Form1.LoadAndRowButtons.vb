@@ -46,8 +46,6 @@ Partial Public Class Form1
             Form2.Item5_lbl.Text = Item5_txt.Text
             Form2.Time5_lbl.Text = MM5 & ":" & SS5
             Timer5.Enabled = True
-        Else
-
         End If
     End Sub
 
@@ -352,8 +350,6 @@ Partial Public Class Form1
             Form2.Item1_lbl.Text = Item1_txt.Text
             Form2.Time1_lbl.Text = MM1 & ":" & SS1
             Timer1.Enabled = True
-        Else
-
         End If
     End Sub
 
@@ -400,8 +396,6 @@ Partial Public Class Form1
             Form2.Item2_lbl.Text = Item2_txt.Text
             Form2.Time2_lbl.Text = MM2 & ":" & SS2
             Timer2.Enabled = True
-        Else
-
         End If
     End Sub
 
@@ -448,8 +442,6 @@ Partial Public Class Form1
             Form2.Item3_lbl.Text = Item3_txt.Text
             Form2.Time3_lbl.Text = MM3 & ":" & SS3
             Timer3.Enabled = True
-        Else
-
         End If
     End Sub
 
