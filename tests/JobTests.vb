@@ -4,7 +4,7 @@ Public Class JobTests
     Private Shared ReadOnly RunFolder As String = Environment.GetEnvironmentVariable("HOME")
 
     <Fact>
-    Public Sub J1_ItemTimerCountsDownFromTheDefaultMinutesToDone()
+    Public Sub ItemTimerCountsDownFromTheDefaultMinutesToDone()
         OnUI(Sub()
                  Dim main = StartMain()
                  main.Apply1_btn.PerformClick()
@@ -30,7 +30,7 @@ Public Class JobTests
     End Sub
 
     <Fact>
-    Public Sub J2_HorseTimerCountsDownFromEightThirty()
+    Public Sub HorseTimerCountsDownFromEightThirty()
         OnUI(Sub()
                  Dim main = StartMain()
                  main.Item7_txt.Text = "말"
@@ -48,7 +48,7 @@ Public Class JobTests
     End Sub
 
     <Fact>
-    Public Sub J3_ResetStopAndResetAllPutRowsBackToIdle()
+    Public Sub ResetStopAndResetAllPutRowsBackToIdle()
         OnUI(Sub()
                  Dim main = StartMain()
                  For Each row In {main.Item2_txt, main.Item3_txt, main.Item4_txt}
@@ -79,7 +79,7 @@ Public Class JobTests
     End Sub
 
     <Fact>
-    Public Sub J4_DoubleClickTakesAMinuteOff()
+    Public Sub DoubleClickTakesAMinuteOff()
         OnUI(Sub()
                  Dim main = StartMain()
                  main.Item5_txt.Text = "아이템"
@@ -104,7 +104,7 @@ Public Class JobTests
     End Sub
 
     <Fact>
-    Public Sub J5_QuickTimerStartsStopsAndEnds()
+    Public Sub QuickTimerStartsStopsAndEnds()
         OnUI(Sub()
                  Dim main = StartMain()
                  main.Quick_btn.PerformClick()
@@ -124,7 +124,7 @@ Public Class JobTests
     End Sub
 
     <Fact>
-    Public Sub J6_CooldownsArmCancelAndFire()
+    Public Sub CooldownsArmCancelAndFire()
         OnUI(Sub()
                  Dim main = StartMain()
                  main.BAdv_btn.PerformClick()
@@ -145,7 +145,7 @@ Public Class JobTests
     End Sub
 
     <Fact>
-    Public Sub J7_ClockAlertsAreStoredAndRestored()
+    Public Sub ClockAlertsAreStoredAndRestored()
         OnUI(Sub()
                  Dim main = StartMain()
                  Assert.True(main.LoyalTrade.Enabled)
@@ -165,7 +165,7 @@ Public Class JobTests
     End Sub
 
     <Fact>
-    Public Sub J8_CustomAlarmIsCheckedSetStoredAndFires()
+    Public Sub CustomAlarmIsCheckedSetStoredAndFires()
         OnUI(Sub()
                  Dim main = StartMain()
                  Settings.CM1 = "7"
@@ -198,7 +198,7 @@ Public Class JobTests
     End Sub
 
     <Fact>
-    Public Sub J9_OverlayAndItsClockFollowTheCheckboxes()
+    Public Sub OverlayAndItsClockFollowTheCheckboxes()
         OnUI(Sub()
                  Dim main = StartMain()
                  Assert.True(Forms.Form2.Visible)
@@ -221,7 +221,7 @@ Public Class JobTests
     End Sub
 
     <Fact>
-    Public Sub J10_SettingsWindowIsRefusedWhileACountShowsAndSetsTheDefaultMinutes()
+    Public Sub SettingsWindowIsRefusedWhileACountShowsAndSetsTheDefaultMinutes()
         OnUI(Sub()
                  Dim main = StartMain()
                  main.Quick_btn.PerformClick()
@@ -247,7 +247,7 @@ Public Class JobTests
     End Sub
 
     <Fact>
-    Public Sub J11_EnterMovesTheOverlayToThePositionWindow()
+    Public Sub EnterMovesTheOverlayToThePositionWindow()
         OnUI(Sub()
                  StartMain()
                  Dim position = Forms.Form4
@@ -262,7 +262,7 @@ Public Class JobTests
     End Sub
 
     <Fact>
-    Public Sub J12_BossOverlayIsShownStoredAndPlaced()
+    Public Sub BossOverlayIsShownStoredAndPlaced()
         OnUI(Sub()
                  Dim main = StartMain()
                  Assert.True(Forms.BossTimerOverLay.Visible)
@@ -292,7 +292,7 @@ Public Class JobTests
     End Sub
 
     <Fact>
-    Public Sub J13_NoticeIsTopmostAndNamesWhatIsDue()
+    Public Sub NoticeIsTopmostAndNamesWhatIsDue()
         OnUI(Sub()
                  StartMain()
                  MT = 9
@@ -304,7 +304,7 @@ Public Class JobTests
     End Sub
 
     <Fact>
-    Public Sub J14_LiveCheckShowsOnAirAndTheLinksOpenTheChannel()
+    Public Sub LiveCheckShowsOnAirAndTheLinksOpenTheChannel()
         OnUI(Sub()
                  Dim main = StartMain()
                  Dim live = IO.Path.Combine(RunFolder, "live")
@@ -335,7 +335,7 @@ Public Class JobTests
     End Sub
 
     <Fact>
-    Public Sub J15_GuildCodeIsRefused()
+    Public Sub GuildCodeIsRefused()
         OnUI(Sub()
                  Dim main = StartMain()
                  For Each code In {"1234", ""}
@@ -346,7 +346,7 @@ Public Class JobTests
     End Sub
 
     <Fact>
-    Public Sub J16_DoubleClickSwapsThePictures()
+    Public Sub DoubleClickSwapsThePictures()
         OnUI(Sub()
                  Dim main = StartMain()
                  DoubleClick(main.PictureBox1)
@@ -359,7 +359,7 @@ Public Class JobTests
     End Sub
 
     <Fact>
-    Public Sub J17_ItemNamesAreKeptForTheNextStart()
+    Public Sub ItemNamesAreKeptForTheNextStart()
         OnUI(Sub()
                  Dim main = StartMain()
                  main.Item1_txt.Text = "물약"
